@@ -17,7 +17,7 @@ Public Interface IService
     Function Hello(<MessageParameter(Name:="hello")> ByVal hello1 As String) As String
 End Interface
 
-<ServiceBehavior(InstanceContextMode:=InstanceContextMode.Single)>
+<ServiceBehavior(InstanceContextMode:=InstanceContextMode.Single, UseSynchronizationContext:=False)>
 Public Class Service
     Implements IService
 
