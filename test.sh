@@ -17,8 +17,9 @@ if ! locale -a | grep -qx he_IL.utf8; then
 fi
 # Mono's beep spins for ever on a machine with no sound card and starves its thread pool.
 [ -e /proc/asound/card0 ] || [ -e /etc/asound.conf ] || echo 'pcm.!default { type null }' > /etc/asound.conf
-pgrep -x cupsd >/dev/null || cupsd
-for _ in $(seq 20); do lpstat -r >/dev/null 2>&1 && break; sleep 0.5; done
+running() { lpstat -r 2>/dev/null | grep -q 'scheduler is running'; }
+running || cupsd
+for _ in $(seq 20); do running && break; sleep 0.5; done
 if ! lpstat -d 2>/dev/null | grep -q ': PDF$'; then
   lpadmin -p PDF -E -v cups-pdf:/ -m "$(lpinfo -m | grep -o '^[^ ]*CUPS-PDF_opt.ppd')"
   lpadmin -d PDF
