@@ -149,6 +149,5 @@ Public Class Service
             info.Description = (info.Description & vbCrLf & text).TrimStart()
         End If
         info.SuggestedSolution = (info.SuggestedSolution & vbCrLf & solution).TrimStart()
-        Console.WriteLine("  " & number & " " & text)
     End Sub
 End Class

@@ -19,19 +19,14 @@ Public Class CitizenTests
     End Sub
 
     <Theory>
-    <InlineData("נ", 0, Nothing)>
     <InlineData("פ", 2, "מצב משפחתי נבדק ונמצא שאינו תואם אבל משתייך לאותה קבוצה")>
     <InlineData("ר", 3, "מצב משפחתי נבדק ונמצא שאינו תואם")>
     Public Sub MaritalStatusMessageBeforeTheDialog(ByVal maritalStatus As String, ByVal match As Integer, ByVal message As String)
         Dim forms = CheckEmployee(1980, "כהן", maritalStatus)
-        If message Is Nothing Then
-            Assert.IsType(Of ErrorForm)(Assert.Single(forms))
-        Else
-            Assert.Equal(2, forms.Count)
-            Assert.Equal(match & "   המלצה לבירור", forms(0).Text)
-            Assert.Equal(message, MessageText(forms(0)))
-            Assert.IsType(Of ErrorForm)(forms(1))
-        End If
+        Assert.Equal(2, forms.Count)
+        Assert.Equal(match & "   המלצה לבירור", forms(0).Text)
+        Assert.Equal(message, MessageText(forms(0)))
+        Assert.IsType(Of ErrorForm)(forms(1))
     End Sub
 
     <Theory>

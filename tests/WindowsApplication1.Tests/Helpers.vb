@@ -14,8 +14,13 @@ Module Helpers
         host = ServiceStub.Service.Start(New ServiceClient().Endpoint.Address.Uri.ToString(), ConstLoginName, ConstPassword)
     End Sub
 
-    ''' <summary>Runs action; each modal form it opens goes to onOpen, is closed, and is returned in order.</summary>
+    ''' <summary>
+    ''' Runs action; each modal form it opens goes to onOpen, is closed, and is returned in order. Forms
+    ''' install no synchronization context: under Mono a service call on a thread that has one now and
+    ''' then waits for its reply until it times out.
+    ''' </summary>
     Public Function Dialogs(ByVal action As Action, Optional ByVal onOpen As Action(Of Form) = Nothing) As List(Of Form)
+        WindowsFormsSynchronizationContext.AutoInstall = False
         Dim opened As New List(Of Form)
         Using timer As New Timer With {.Interval = 300}
             AddHandler timer.Tick,
