@@ -16,8 +16,7 @@ Module Helpers
 
     ''' <summary>
     ''' Runs action; each modal form it opens goes to onOpen, is closed, and is returned in order. Forms
-    ''' install no synchronization context: under Mono a service call on a thread that has one now and
-    ''' then waits for its reply until it times out.
+    ''' install no synchronization context, as at the program's start (My Project\Application.Designer.vb).
     ''' </summary>
     Public Function Dialogs(ByVal action As Action, Optional ByVal onOpen As Action(Of Form) = Nothing) As List(Of Form)
         WindowsFormsSynchronizationContext.AutoInstall = False
