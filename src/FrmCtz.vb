@@ -135,7 +135,7 @@ Public Class FrmCtz
 
 
     ''' <summary>
-    ''' Connectivity check that calls Hello and shows the reply. Any error jumps to Stop.
+    ''' Connectivity check that calls Hello and shows the reply. Any error shows the communication message.
     ''' </summary>
     Public Sub BdiktConnection()
         Dim fixedRef1 As New ServiceReference1.ServiceClient
@@ -154,7 +154,9 @@ Public Class FrmCtz
 
         Exit Sub
 letSet:
-        Stop
+        fixedRef1.Abort()
+        Cursor = Cursors.Default
+        MsgBox("קיימת בעיית תקשורת, נא לבדוק חיבור לאינטרנט או לנסות שוב מאוחר יותר", MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.Critical, "")
     End Sub
 
 
@@ -213,7 +215,7 @@ letSet:
         End If
         ' When the first row shows nothing, its height comes from printButton instead.
         If errorInfo.Number <> 0 OrElse Not String.IsNullOrEmpty(errorInfo.Id) Then
-            offsetY += (errorForm.Controls("textBoxId").Height + spaceY)
+            offsetY += (errorForm.Controls(If(String.IsNullOrEmpty(errorInfo.Id), "textBoxNumber", "textBoxId")).Height + spaceY)
         Else
             offsetY += (errorForm.Controls("printButton").Height + spaceY)
         End If

@@ -78,9 +78,13 @@ Module Module1
         Exit Sub
 
 letSet:
-        ' Only error 5 shows a message. Any other error ends the sub without one.
+        fixedRef1.Abort()
+        FrmCtz.Cursor = Cursors.Default
+        ' Error 5 shows the communication message. Any other error shows its own description.
         If Err.Number = 5 Then
-            MsgBox("קיימת בעיית תקשורת, נא לבדוק חיבור לאינטרנט או לנסות שוב מאוחר יותר", MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, "")
+            MsgBox("קיימת בעיית תקשורת, נא לבדוק חיבור לאינטרנט או לנסות שוב מאוחר יותר", MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.Critical, "")
+        Else
+            MsgBox(Err.Description, MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.Critical, "")
         End If
     End Sub
 

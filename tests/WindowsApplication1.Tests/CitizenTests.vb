@@ -38,4 +38,12 @@ Public Class CitizenTests
         Assert.Equal(text, form.Controls(shown).Text)
         Assert.Single(form.Controls.OfType(Of TextBox)().Where(Function(c) c.Name.EndsWith("Description")))
     End Sub
+
+    <Fact>
+    Public Sub IdThatIsNoNumberShowsTheErrorAndRestoresTheCursor()
+        StIdCitizen = "12345678x"
+        Dim box = Assert.Single(Dialogs(Sub() BdiktPrtCitizen(New ZALNOLIAUser, New Business)))
+        Assert.Contains("12345678x", MessageText(box))
+        Assert.Equal(Cursors.Default, WindowsApplication1.My.MyProject.Forms.FrmCtz.Cursor)
+    End Sub
 End Class

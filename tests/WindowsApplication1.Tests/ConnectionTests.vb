@@ -6,4 +6,13 @@ Public Class ConnectionTests
         Assert.Equal("בדיקת התחברות", box.Text)
         Assert.StartsWith("שלום רב מביטוח לאומי", MessageText(box))
     End Sub
+
+    <Fact>
+    Public Sub UnreachableServiceShowsTheCommunicationMessage()
+        StopStandIn()
+        Dim form As New FrmCtz()
+        Dim box = Assert.Single(Dialogs(Sub() form.BdiktConnection()))
+        Assert.Equal("קיימת בעיית תקשורת, נא לבדוק חיבור לאינטרנט או לנסות שוב מאוחר יותר", MessageText(box))
+        Assert.Equal(Cursors.Default, form.Cursor)
+    End Sub
 End Class

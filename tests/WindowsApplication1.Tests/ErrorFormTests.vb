@@ -36,6 +36,13 @@ Public Class ErrorFormTests
     End Sub
 
     <Fact>
+    Public Sub NumberWithoutIdKeepsTheFirstRow()
+        Dim form = Show(New ErrorInfo With {.Exists = True, .Number = 5, .Description = "שגיאה"})
+        Assert.False(form.Controls.ContainsKey("textBoxId"))
+        Assert.Equal(form.Controls("textBoxNumber").Bottom + 7, form.Controls("textBoxDescription").Top)
+    End Sub
+
+    <Fact>
     Public Sub ConfirmationWhenNeitherErrorNorCaution()
         Dim printShown As Boolean = True
         Dim form = Show(New ErrorInfo(), Sub(f) printShown = f.Controls("printButton").Visible)

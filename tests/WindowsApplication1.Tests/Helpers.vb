@@ -14,6 +14,12 @@ Module Helpers
         host = ServiceStub.Service.Start(New ServiceClient().Endpoint.Address.Uri.ToString(), ConstLoginName, ConstPassword)
     End Sub
 
+    ''' <summary>Stops the stand-in, so that the service can't be reached until the next StartStandIn.</summary>
+    Public Sub StopStandIn()
+        If host IsNot Nothing Then host.Close()
+        host = Nothing
+    End Sub
+
     ''' <summary>
     ''' Runs action; each modal form it opens goes to onOpen, is closed, and is returned in order. Forms
     ''' install no synchronization context, as at the program's start (My Project\Application.Designer.vb).
