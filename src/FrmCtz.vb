@@ -18,7 +18,7 @@ Public Class FrmCtz
         ' The size given here is discarded when Split replaces the array. The command line needs
         ' at least 11 backslash-separated fields, or the indexing below throws.
         Dim StWorkerInfaArr(10) As String
-        Dim fixedRef1 As New ServiceReference1.ServiceClient
+        Dim client As New ServiceReference1.ServiceClient
         Dim SldSwHours As Long
         ' Command() returns the arguments after the program name as one string.
         StCommand = Command()
@@ -35,12 +35,12 @@ Public Class FrmCtz
         ZalnoliaUserInfo.SoftwareCodeId = "<SOFTWARE_CODE_ID>"
         ' The returned object replaces the one that was sent, so ErrorInfo and anything the
         ' service filled in are kept. This returned object is the one passed to CheckBusiness2.
-        ZalnoliaUserInfo = fixedRef1.CheckZALNOLIAUser(ZalnoliaUserInfo)
+        ZalnoliaUserInfo = client.CheckZALNOLIAUser(ZalnoliaUserInfo)
         ' On a sign-in error the dialog is shown, and End stops the process once it is dismissed.
         If ZalnoliaUserInfo.ErrorInfo.Exists Then
             FrmCtz.DisplayErrorInfo(ZalnoliaUserInfo.ErrorInfo)
-            fixedRef1.Close()
-            CloseServiceClient(fixedRef1)
+            client.Close()
+            CloseServiceClient(client)
             End
         End If
 
@@ -70,50 +70,50 @@ Public Class FrmCtz
             StNumYshut = Trim(StWorkerInfaArr(9))
             StNumPenkas = Trim(StWorkerInfaArr(10))
 
-            Dim BizFixed As New ServiceReference1.Business
+            Dim BusinessInfo As New ServiceReference1.Business
 
             ' An empty numeric field becomes 0. Non-numeric text throws a FormatException from
             ' Convert.ToInt64.
             If String.IsNullOrEmpty(StTikNekuyemDoch) Then
-                BizFixed.IdNumber = Convert.ToInt64(0)
+                BusinessInfo.IdNumber = Convert.ToInt64(0)
             Else
-                BizFixed.IdNumber = Convert.ToInt64(StTikNekuyemDoch)
+                BusinessInfo.IdNumber = Convert.ToInt64(StTikNekuyemDoch)
             End If
 
-            BizFixed.Name = StNameMaasikDoch
+            BusinessInfo.Name = StNameMaasikDoch
 
             If String.IsNullOrEmpty(StNumYshut) Then
-                BizFixed.EntityID = Convert.ToInt64(0)
+                BusinessInfo.EntityID = Convert.ToInt64(0)
             Else
-                BizFixed.EntityID = Convert.ToInt64(StNumYshut)
+                BusinessInfo.EntityID = Convert.ToInt64(StNumYshut)
             End If
             If String.IsNullOrEmpty(StTikNikuyimBmas) Then
-                BizFixed.IRSIdNumber = Convert.ToInt64(0)
+                BusinessInfo.IRSIdNumber = Convert.ToInt64(0)
             Else
-                BizFixed.IRSIdNumber = Convert.ToInt64(StTikNikuyimBmas)
+                BusinessInfo.IRSIdNumber = Convert.ToInt64(StTikNikuyimBmas)
             End If
 
             ' IsProduction was set to True above, so NotebookId comes from field 10. Otherwise it
             ' is cut from the padded IdNumber: 123456789 becomes "00123456789", and Substring(5,
             ' 6) gives "456789".
             If ZalnoliaUserInfo.IsProduction Then
-                BizFixed.NotebookId = StNumPenkas
+                BusinessInfo.NotebookId = StNumPenkas
             Else
-                BizFixed.NotebookId = String.Format("{0:00000000000}", BizFixed.IdNumber).Substring(5, 6)
+                BusinessInfo.NotebookId = String.Format("{0:00000000000}", BusinessInfo.IdNumber).Substring(5, 6)
             End If
 
             ' The returned Business, not the one built here, is what the citizen check receives.
-            BizFixed = fixedRef1.CheckBusiness2(ZalnoliaUserInfo, BizFixed)
-            If BizFixed.ErrorInfo.Exists Then
-                CloseServiceClient(fixedRef1)
-                FrmCtz.DisplayErrorInfo(BizFixed.ErrorInfo)
-                fixedRef1.Close()
-                CloseServiceClient(fixedRef1)
+            BusinessInfo = client.CheckBusiness2(ZalnoliaUserInfo, BusinessInfo)
+            If BusinessInfo.ErrorInfo.Exists Then
+                CloseServiceClient(client)
+                FrmCtz.DisplayErrorInfo(BusinessInfo.ErrorInfo)
+                client.Close()
+                CloseServiceClient(client)
 
                 End
             End If
             ' Runs the citizen check and shows the result dialog, which blocks until it is closed.
-            BdiktPrtCitizen(ZalnoliaUserInfo, BizFixed)
+            BdiktPrtCitizen(ZalnoliaUserInfo, BusinessInfo)
 
             Cursor = Cursors.Default
             ' Clears the shared module fields that BdiktPrtCitizen read.
@@ -129,7 +129,7 @@ Public Class FrmCtz
 
         ' End stops the process at once without disposing objects, so the client is closed before
         ' it.
-        CloseServiceClient(fixedRef1)
+        CloseServiceClient(client)
         End
     End Sub
 
@@ -138,23 +138,23 @@ Public Class FrmCtz
     ''' Connectivity check that calls Hello and shows the reply. Any error shows the communication message.
     ''' </summary>
     Public Sub BdiktConnection()
-        Dim fixedRef1 As New ServiceReference1.ServiceClient
-        Dim StStudents As String = Nothing
+        Dim client As New ServiceReference1.ServiceClient
+        Dim StReply As String = Nothing
 
-        On Error GoTo letSet
+        On Error GoTo ErrorHandler
 
         Cursor = Cursors.AppStarting
-        StStudents = fixedRef1.Hello("שלום רב מביטוח לאומי")
+        StReply = client.Hello("שלום רב מביטוח לאומי")
 
 
-        MsgBox(StStudents, MsgBoxStyle.MsgBoxRtlReading, "בדיקת התחברות")
+        MsgBox(StReply, MsgBoxStyle.MsgBoxRtlReading, "בדיקת התחברות")
 
-        fixedRef1.Close()
+        client.Close()
         Cursor = Cursors.Default
 
         Exit Sub
-letSet:
-        fixedRef1.Abort()
+ErrorHandler:
+        client.Abort()
         Cursor = Cursors.Default
         MsgBox("קיימת בעיית תקשורת, נא לבדוק חיבור לאינטרנט או לנסות שוב מאוחר יותר", MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.Critical, "")
     End Sub

@@ -33,15 +33,15 @@ Module Module1
     Public Sub BdiktPrtCitizen(ByVal zalnoliaUser As Object, ByVal business As Object)
         Dim str As String
 
-        On Error GoTo letSet
+        On Error GoTo ErrorHandler
 
-        Dim fixedRef1 As New ServiceReference1.ServiceClient
+        Dim client As New ServiceReference1.ServiceClient
         Dim CitzCheck As New ServiceReference1.Citizen
 
 
         FrmCtz.Cursor = Cursors.WaitCursor
         str = ""
-        ' The id must fit in an Integer. Any runtime error jumps to letSet.
+        ' The id must fit in an Integer. Any runtime error jumps to ErrorHandler.
         CitzCheck.IdNumber = CInt(StIdCitizen)
         CitzCheck.LastName = StFamilyName
         CitzCheck.FirstName = StPrivateName
@@ -51,8 +51,8 @@ Module Module1
 
 
 
-        CitzCheck = fixedRef1.CheckCitizen2(zalnoliaUser, business, CitzCheck)
-        fixedRef1.Close()
+        CitzCheck = client.CheckCitizen2(zalnoliaUser, business, CitzCheck)
+        client.Close()
 
         str = ""
 
@@ -77,8 +77,8 @@ Module Module1
 
         Exit Sub
 
-letSet:
-        fixedRef1.Abort()
+ErrorHandler:
+        client.Abort()
         FrmCtz.Cursor = Cursors.Default
         ' Error 5 shows the communication message. Any other error shows its own description.
         If Err.Number = 5 Then
