@@ -19,20 +19,19 @@ Public Class FrmCtz
         ' at least 11 backslash-separated fields, or the indexing below throws.
         Dim StWorkerInfaArr(10) As String
         Dim client As New ServiceReference1.ServiceClient
-        Dim SldSwHours As Long
         ' Command() returns the arguments after the program name as one string.
         StCommand = Command()
 
         Dim ZalnoliaUserInfo As New ServiceReference1.ZALNOLIAUser
-        ZalnoliaUserInfo.LoginName = "<LOGIN_NAME>"
-        ZalnoliaUserInfo.Password = "<PASSWORD>"
-        ZalnoliaUserInfo.LoginId = "<LOGIN_ID>"
+        ZalnoliaUserInfo.LoginName = ConstLoginName
+        ZalnoliaUserInfo.Password = ConstPassword
+        ZalnoliaUserInfo.LoginId = ConstLoginId
         ZalnoliaUserInfo.IsProduction = True
-        ZalnoliaUserInfo.CheckSum = ""
-        ZalnoliaUserInfo.SoftwareDescription = "אלפא שכר"
-        ZalnoliaUserInfo.SoftwareVersion = "1.39"
-        ZalnoliaUserInfo.CompanySoftwareName = "אלפא מערכות בע''מ"
-        ZalnoliaUserInfo.SoftwareCodeId = "<SOFTWARE_CODE_ID>"
+        ZalnoliaUserInfo.CheckSum = ConstCheckSum
+        ZalnoliaUserInfo.SoftwareDescription = ConstSoftwareDescription
+        ZalnoliaUserInfo.SoftwareVersion = ConstAppVersion
+        ZalnoliaUserInfo.CompanySoftwareName = ConstCompanySoftwareName
+        ZalnoliaUserInfo.SoftwareCodeId = ConstSoftwareCodeId
         ' The returned object replaces the one that was sent, so ErrorInfo and anything the
         ' service filled in are kept. This returned object is the one passed to CheckBusiness2.
         ZalnoliaUserInfo = client.CheckZALNOLIAUser(ZalnoliaUserInfo)
@@ -75,7 +74,7 @@ Public Class FrmCtz
             ' An empty numeric field becomes 0. Non-numeric text throws a FormatException from
             ' Convert.ToInt64.
             If String.IsNullOrEmpty(StTikNekuyemDoch) Then
-                BusinessInfo.IdNumber = Convert.ToInt64(0)
+                BusinessInfo.IdNumber = 0
             Else
                 BusinessInfo.IdNumber = Convert.ToInt64(StTikNekuyemDoch)
             End If
@@ -83,12 +82,12 @@ Public Class FrmCtz
             BusinessInfo.Name = StNameMaasikDoch
 
             If String.IsNullOrEmpty(StNumYshut) Then
-                BusinessInfo.EntityID = Convert.ToInt64(0)
+                BusinessInfo.EntityID = 0
             Else
                 BusinessInfo.EntityID = Convert.ToInt64(StNumYshut)
             End If
             If String.IsNullOrEmpty(StTikNikuyimBmas) Then
-                BusinessInfo.IRSIdNumber = Convert.ToInt64(0)
+                BusinessInfo.IRSIdNumber = 0
             Else
                 BusinessInfo.IRSIdNumber = Convert.ToInt64(StTikNikuyimBmas)
             End If
